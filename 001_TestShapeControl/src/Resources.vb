@@ -24,8 +24,7 @@ Friend Class Resources
             ' Created on first use and then reused. The base name must match the embedded resource
             ' name, or every lookup below throws MissingManifestResourceException.
             If Object.ReferenceEquals(resourceMan, Nothing) Then
-                Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("TestShapeControl.Resources", GetType(Resources).Assembly)
-                resourceMan = temp
+                resourceMan = New Global.System.Resources.ResourceManager("TestShapeControl.Resources", GetType(Resources).Assembly)
             End If
             Return resourceMan
         End Get

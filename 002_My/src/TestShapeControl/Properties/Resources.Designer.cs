@@ -28,8 +28,7 @@ namespace TestShapeControl.Properties {
         internal static global::System.Resources.ResourceManager ResourceManager {
             get {
                 if (object.ReferenceEquals(resourceMan, null)) {
-                    global::System.Resources.ResourceManager temp = new global::System.Resources.ResourceManager("TestShapeControl.Properties.Resources", typeof(Resources).Assembly);
-                    resourceMan = temp;
+                    resourceMan = new global::System.Resources.ResourceManager("TestShapeControl.Properties.Resources", typeof(Resources).Assembly);
                 }
                 return resourceMan;
             }
